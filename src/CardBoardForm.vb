@@ -26,10 +26,11 @@ Partial Friend Class CardBoardForm
     ''' </summary>
     Private Sub つたえよう画面_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         strAppPath = My.Application.Info.DirectoryPath
-        ' Paths below are built by plain concatenation, so strAppPath must end in a backslash.
-        If Strings.Right(strAppPath, 1) <> "\" Then strAppPath = strAppPath & "\"
-        imgPath = strAppPath & "img\"
-        wavPath = strAppPath & "wav\"
+        ' Paths below are built by plain concatenation, so strAppPath must end in the system's
+        ' separator.
+        If Strings.Right(strAppPath, 1) <> IO.Path.DirectorySeparatorChar Then strAppPath = strAppPath & IO.Path.DirectorySeparatorChar
+        imgPath = strAppPath & "img" & IO.Path.DirectorySeparatorChar
+        wavPath = strAppPath & "wav" & IO.Path.DirectorySeparatorChar
         PictureBox2.Visible = False
         PictureBox3.Visible = False
         card_select_1 = 1

@@ -22,13 +22,13 @@ Public Class Voice
     Private Sub BtnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn1.Click
         Dim i As Integer
         Dim stPath As String = Environment.CurrentDirectory
-        stPath = stPath & ".\Card"
+        stPath = stPath & IO.Path.DirectorySeparatorChar & "Card"
         Dim ar() As String = IO.Directory.GetDirectories(stPath)
         LstCard.Items.Clear()
         For i = 0 To ar.Length - 1
-            ' Keeps only the text after the last backslash, so "...\Card\animals" is listed as
+            ' Keeps only the text after the last separator, so "...\Card\animals" is listed as
             ' "animals".
-            LstCard.Items.Add(Mid(ar(i), InStrRev(ar(i), "\") + 1))
+            LstCard.Items.Add(Mid(ar(i), InStrRev(ar(i), IO.Path.DirectorySeparatorChar) + 1))
         Next
     End Sub
 
@@ -109,17 +109,17 @@ Public Class Voice
     Private Sub LstCard_Selected(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCard.SelectedIndexChanged
         Dim i As Integer
         Dim stPath As String = Environment.CurrentDirectory
-        stPath = stPath & ".\Card"
+        stPath = stPath & IO.Path.DirectorySeparatorChar & "Card"
 
         Dim obj As System.Windows.Forms.ListBox = sender
-        stPath += "\" & obj.SelectedItem
+        stPath += IO.Path.DirectorySeparatorChar & obj.SelectedItem
         ' Row height must be set before thumbnails are sized, since they fit 100 - 2*spacing = 94
         ' pixels.
         LBox1.ItemHeight = 100
         LBox1.Items.Clear()
         ' Subfolders "1", "2" and "3" feed the three columns; a missing one leaves its column
         ' empty.
-        Dim stPath1 As String = stPath & "\1"
+        Dim stPath1 As String = stPath & IO.Path.DirectorySeparatorChar & "1"
         If IO.Directory.Exists(stPath1) = True Then
             Dim files() As String = IO.Directory.GetFiles(stPath1, "*.jpg")
             Dim img As Bitmap
@@ -139,7 +139,7 @@ Public Class Voice
 
         LBox2.ItemHeight = 100
         LBox2.Items.Clear()
-        Dim stPath2 As String = stPath & "\2"
+        Dim stPath2 As String = stPath & IO.Path.DirectorySeparatorChar & "2"
         If IO.Directory.Exists(stPath2) = True Then
             Dim files() As String = IO.Directory.GetFiles(stPath2, "*.jpg")
             Dim img As Bitmap
@@ -157,7 +157,7 @@ Public Class Voice
 
         LBox3.ItemHeight = 100
         LBox3.Items.Clear()
-        Dim stPath3 As String = stPath & "\3"
+        Dim stPath3 As String = stPath & IO.Path.DirectorySeparatorChar & "3"
         If IO.Directory.Exists(stPath3) = True Then
             Dim files() As String = IO.Directory.GetFiles(stPath3, "*.jpg")
             Dim img As Bitmap
