@@ -1,0 +1,117 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class BoardTests
+
+    <Fact>
+    Public Sub CardBoardAndVoiceOpen()
+        NewWorkingFolder()
+        Using board As New CardBoardForm(), voice As New Voice()
+            board.Show()
+            voice.Show()
+            Assert.True(board.Visible)
+            Assert.True(voice.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EndHidesTheBoardAndStartShowsItAgain()
+        Dim forms = つたえよう.My.MyProject.Forms
+        forms.スタート.Show()
+        forms.スタート.Button1.PerformClick()
+        Dim board As CardBoardForm = forms.CardBoardForm
+        Assert.True(board.Visible)
+        Assert.False(forms.スタート.Visible)
+        board.Command3(2).PerformClick()
+        board.Command2.PerformClick()
+        Assert.False(board.Visible)
+        Assert.True(forms.スタート.Visible)
+        forms.スタート.Button1.PerformClick()
+        Assert.Same(board, forms.CardBoardForm)
+        Assert.True(board.Visible)
+        Assert.Equal(3S, board.card_select_1)
+        forms.スタート.Dispose()
+        board.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PanelsLoadCardsByCategoryAndBlock()
+        Using board As CardBoardForm = OpenBoard()
+            Assert.Equal({111, 112, 113}, Widths(board.Image1, 3))
+            Assert.Equal({111, 112, 113}, Widths(board.Image2, 3))
+            board.Command3(2).PerformClick()
+            Assert.Equal({311, 312, 313}, Widths(board.Image1, 3))
+            board.Command1(3).PerformClick()
+            Assert.Equal({341, 0, 343}, Widths(board.Image1, 3))
+            Assert.Equal({111, 112, 113}, Widths(board.Image2, 3))
+            ' img342.jpg is missing: its slot is empty and a click on it does nothing.
+            Click(board.Image1(1))
+            Assert.Null(board.Img2.Image)
+            Assert.Equal(0S, board.card_list_no)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PickingACardShowsItAndAddsItToTheLine()
+        Using board As CardBoardForm = OpenBoard()
+            board.Command4_(2).PerformClick()
+            Click(board.Image1(0))
+            Assert.Same(board.Image1(0).Image, board.Img2.Image)
+            Press(board, "6"c)
+            Assert.Same(board.Image2(2).Image, board.Img2.Image)
+            Assert.Equal({"111", "313", "", "", ""}, board.card)
+            Assert.Equal({111, 313, 0, 0, 0}, Widths(board.Image6, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TrimAndClearTheLine()
+        Using board As CardBoardForm = OpenBoard()
+            Press(board, "1"c)
+            Press(board, "2"c)
+            board.Command4.PerformClick()
+            Assert.Equal({"111", "", "", "", ""}, board.card)
+            Assert.Equal({111, 0, 0, 0, 0}, Widths(board.Image6, 5))
+            Press(board, "3"c)
+            board.Command5.PerformClick()
+            Assert.Equal(0S, board.card_list_no)
+            Assert.Equal({"", "", "", "", ""}, board.card)
+            Assert.Equal({0, 0, 0, 0, 0}, Widths(board.Image6, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LineAddsARepeatOnceKeepsTheNewestFiveAndIgnoresTrimWhenEmpty()
+        Using board As CardBoardForm = OpenBoard()
+            board.Command4.PerformClick()
+            Assert.Equal(0S, board.card_list_no)
+            board.Command4_(2).PerformClick()
+            For Each key As Char In "1123456"
+                Press(board, key)
+            Next
+            Assert.Equal(5S, board.card_list_no)
+            Assert.Equal({"112", "113", "311", "312", "313"}, board.card)
+            Assert.Equal({112, 113, 311, 312, 313}, Widths(board.Image6, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintingDrawsTheLineOnThePage()
+        Using board As CardBoardForm = OpenBoard()
+            Press(board, "1"c)
+            Dim preview As New Drawing.Printing.PreviewPrintController()
+            board.PrintDocument1.PrintController = preview
+            board.PrintDocument1.DefaultPageSettings.Landscape = True
+            board.PrintDocument1.Print()
+            Dim info As Drawing.Printing.PreviewPageInfo = preview.GetPreviewPageInfo()(0)
+            Dim page As New Bitmap(info.Image)
+            ' The first card is drawn at (50, 200), 1.5 times its slot's size, in hundredths of an
+            ' inch.
+            Dim scale As Double = page.Width / info.PhysicalSize.Width
+            Dim x As Integer = CInt((50 + board.Image6(0).Width * 0.75) * scale)
+            Dim card As Color = page.GetPixel(x, CInt((200 + board.Image6(0).Height * 0.75) * scale))
+            Dim below As Color = page.GetPixel(x, CInt((200 + board.Image6(0).Height * 1.6) * scale))
+            Assert.True(card.R > 200 AndAlso card.G < 60 AndAlso card.B < 60, card.ToString())
+            Assert.True(below.R > 200 AndAlso below.G > 200 AndAlso below.B > 200, below.ToString())
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,35 @@
+Public Class VoiceTests
+
+    <Fact>
+    Public Sub VoiceListsSetsAndFillsColumnsWithThumbnails()
+        Dim folder As String = NewWorkingFolder()
+        Dim animals As String = IO.Path.Combine(folder, "Card", "animals")
+        MakeJpg(IO.Path.Combine(animals, "1", "dog.jpg"), 400, 300)
+        MakeJpg(IO.Path.Combine(animals, "1", "cat.jpg"), 300, 600)
+        MakeJpg(IO.Path.Combine(animals, "2", "eat.jpg"), 400, 300)
+        MakeJpg(IO.Path.Combine(animals, "3", "go.jpg"), 400, 300)
+        Dim voice As New Voice()
+        voice.Show()
+        Assert.Equal({"animals"}, voice.LstCard.Items.Cast(Of String)())
+        voice.LstCard.SelectedIndex = 0
+        Assert.Equal({2, 1, 1}, {voice.LBox1.Items.Count, voice.LBox2.Items.Count, voice.LBox3.Items.Count})
+        Dim sizes = voice.LBox1.Items.Cast(Of Image)().Select(Function(thumbnail) thumbnail.Size).ToList()
+        Assert.Contains(New Size(47, 94), sizes)
+        Assert.Contains(New Size(125, 94), sizes)
+        voice.LBox1.SelectedIndex = 0
+        voice.LBox3.SelectedIndex = 0
+        voice.Button3.PerformClick()
+        Assert.Equal({-1, -1, -1}, {voice.LBox1.SelectedIndex, voice.LBox2.SelectedIndex, voice.LBox3.SelectedIndex})
+        voice.Button2.PerformClick()
+        Assert.True(voice.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CreateThumbnailFitsTheBoxAndKeepsTheShape()
+        Using voice As New Voice(), wide As New Bitmap(400, 300), tall As New Bitmap(300, 600)
+            Assert.Equal(New Size(125, 94), voice.createThumbnail(wide, 194, 94).Size)
+            Assert.Equal(New Size(300, 225), voice.createThumbnail(wide, 300, 400).Size)
+            Assert.Equal(New Size(47, 94), voice.createThumbnail(tall, 194, 94).Size)
+        End Using
+    End Sub
+End Class
