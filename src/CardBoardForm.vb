@@ -113,7 +113,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(0).Image
                     card_fname = card_select_1 & card_select_2 & "1"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "1.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "1.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -123,7 +123,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(1).Image
                     card_fname = card_select_1 & card_select_2 & "2"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "2.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "2.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -132,7 +132,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(2).Image
                     card_fname = card_select_1 & card_select_2 & "3"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "3.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "3.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -142,7 +142,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(0).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "1"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "1.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "1.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -152,7 +152,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(1).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "2"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "2.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "2.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -162,7 +162,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(2).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "3"
                     On Error Resume Next
-                    My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "3.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "3.wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -326,14 +326,15 @@ Partial Friend Class CardBoardForm
         ' A slot whose picture failed to load stays Nothing, so a missing jpg makes that card
         ' untappable.
         If Image1(Index).Image Is Nothing Then Exit Sub
-        ' Errors are ignored only while showing and playing, so a missing wav still adds the card
-        ' to the line.
+        ' A missing wav is not played, since a background player may raise its error on another
+        ' thread; other errors are ignored only while showing and playing, so the card is still
+        ' added to the line.
         On Error Resume Next
         Img2.Image = Image1(Index).Image
         ' The card name is category, number and card position joined as digits. Category 2, number
         ' 5, third card gives "253", which plays wav253.wav and matches img253.jpg.
         card_fname = card_select_1 & card_select_2 & Index + 1
-        My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & Index + 1 & ".wav", AudioPlayMode.Background)
+        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & Index + 1 & ".wav", AudioPlayMode.Background)
         On Error GoTo 0
         Call list_card()
 
@@ -345,7 +346,7 @@ Partial Friend Class CardBoardForm
         On Error Resume Next
         Img2.Image = Image2(Index).Image
         card_fname = card_selectB_1 & card_selectB_2 & Index + 1
-        My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & Index + 1 & ".wav", AudioPlayMode.Background)
+        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & Index + 1 & ".wav", AudioPlayMode.Background)
         On Error GoTo 0
         Call list_card()
     End Sub
