@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Pictures made for the tests, and the clicks and keys that a person gives the forms.
 ''' </summary>
