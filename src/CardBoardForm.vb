@@ -193,13 +193,13 @@ Partial Friend Class CardBoardForm
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
         Dim Index As Short = Command3.GetIndex(eventSender)
         card_select_1 = Index + 1
-        ' FromOle reads &H8000000F as a system colour, so unselected category buttons follow the
+        ' Unselected category buttons take the system colour Control, so they follow the
         ' Windows theme. The literal colours here are in BGR order.
-        Command3(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command3(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command3(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command3(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command3(4).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        Command3(0).BackColor = System.Drawing.SystemColors.Control
+        Command3(1).BackColor = System.Drawing.SystemColors.Control
+        Command3(2).BackColor = System.Drawing.SystemColors.Control
+        Command3(3).BackColor = System.Drawing.SystemColors.Control
+        Command3(4).BackColor = System.Drawing.SystemColors.Control
         Command3(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         card_select_2 = 1
         Command1(0).BackColor = System.Drawing.ColorTranslator.FromOle(&HCCFFFF) '明るい黄色
@@ -232,11 +232,11 @@ Partial Friend Class CardBoardForm
     Private Sub Command4__Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command4_.Click
         Dim Index As Short = Command4_.GetIndex(sender)
         card_selectB_1 = Index + 1
-        Command4_(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command4_(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command4_(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command4_(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Command4_(4).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        Command4_(0).BackColor = System.Drawing.SystemColors.Control
+        Command4_(1).BackColor = System.Drawing.SystemColors.Control
+        Command4_(2).BackColor = System.Drawing.SystemColors.Control
+        Command4_(3).BackColor = System.Drawing.SystemColors.Control
+        Command4_(4).BackColor = System.Drawing.SystemColors.Control
         Command4_(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         card_selectB_2 = 1
         Command2_(0).BackColor = System.Drawing.ColorTranslator.FromOle(&HCCFFFF) '明るい黄色

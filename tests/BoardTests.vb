@@ -40,6 +40,7 @@ Public Class BoardTests
             Assert.Equal({111, 112, 113}, Widths(board.Image2, 3))
             board.Command3(2).PerformClick()
             Assert.Equal({311, 312, 313}, Widths(board.Image1, 3))
+            Assert.All({0, 1, 3, 4}, Sub(i) Assert.Equal(SystemColors.Control, board.Command3(CShort(i)).BackColor))
             board.Command1(3).PerformClick()
             Assert.Equal({341, 0, 343}, Widths(board.Image1, 3))
             Assert.Equal({111, 112, 113}, Widths(board.Image2, 3))
