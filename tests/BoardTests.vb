@@ -98,20 +98,23 @@ Public Class BoardTests
     <Fact>
     Public Sub PrintingDrawsTheLineOnThePage()
         Using board As CardBoardForm = OpenBoard()
-            Press(board, "1"c)
-            Dim preview As New Drawing.Printing.PreviewPrintController()
-            board.PrintDocument1.PrintController = preview
+            For Each key As Char In "12345"
+                Press(board, key)
+            Next
+            Dim since As Date = Date.Now
             board.PrintDocument1.DefaultPageSettings.Landscape = True
             board.PrintDocument1.Print()
-            Dim info As Drawing.Printing.PreviewPageInfo = preview.GetPreviewPageInfo()(0)
-            Dim page As New Bitmap(info.Image)
-            ' The first card is drawn at (50, 200), 1.5 times its slot's size, in hundredths of an
-            ' inch.
-            Dim scale As Double = page.Width / info.PhysicalSize.Width
-            Dim x As Integer = CInt((50 + board.Image6(0).Width * 0.75) * scale)
-            Dim card As Color = page.GetPixel(x, CInt((200 + board.Image6(0).Height * 0.75) * scale))
-            Dim below As Color = page.GetPixel(x, CInt((200 + board.Image6(0).Height * 1.6) * scale))
-            Assert.True(card.R > 200 AndAlso card.G < 60 AndAlso card.B < 60, card.ToString())
+            ' The cards are drawn from (50, 200), 1.5 times their slot's size and 30 apart, in
+            ' hundredths of an inch.
+            Dim page As Bitmap = PrintedPage(since)
+            Dim w As Double = board.Image6(0).Width * 1.5
+            Dim y As Integer = CInt(200 + board.Image6(0).Height * 0.75)
+            For Each x As Double In {50 + w / 2, 50 + (w + 30) * 4 + w - 5}
+                Assert.InRange(CInt(x), 0, page.Width - 1)
+                Dim card As Color = page.GetPixel(CInt(x), y)
+                Assert.True(card.R > 200 AndAlso card.G < 60 AndAlso card.B < 60, card.ToString())
+            Next
+            Dim below As Color = page.GetPixel(CInt(50 + w / 2), CInt(200 + board.Image6(0).Height * 1.6))
             Assert.True(below.R > 200 AndAlso below.G > 200 AndAlso below.B > 200, below.ToString())
         End Using
     End Sub

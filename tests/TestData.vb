@@ -51,6 +51,26 @@ Friend Module TestData
     End Sub
 
     ''' <summary>
+    ''' Waits for the PDF printer to write a page into ~/PDF after since, and reads the page at
+    ''' 100 dpi, one pixel a hundredth of an inch, through pdftoppm.
+    ''' </summary>
+    Public Function PrintedPage(ByVal since As Date) As Bitmap
+        Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim png As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        For tries As Integer = 1 To 60
+            Threading.Thread.Sleep(500)
+            If Not IO.Directory.Exists(folder) Then Continue For
+            Dim pdf As String = IO.Directory.GetFiles(folder, "*.pdf").FirstOrDefault(Function(f) IO.File.GetLastWriteTime(f) >= since)
+            If pdf Is Nothing Then Continue For
+            Using pdftoppm As Process = Process.Start("pdftoppm", "-r 100 -png -singlefile """ & pdf & """ """ & png & """")
+                pdftoppm.WaitForExit()
+                If pdftoppm.ExitCode = 0 Then Return New Bitmap(png & ".png")
+            End Using
+        Next
+        Throw New TimeoutException("No printed page in " & folder)
+    End Function
+
+    ''' <summary>
     ''' A new empty folder made the working folder, as Voice reads Card under it.
     ''' </summary>
     Public Function NewWorkingFolder() As String
