@@ -96,6 +96,22 @@ Public Class BoardTests
     End Sub
 
     <Fact>
+    Public Sub ReplayPlaysTheLineAndLeavesIt()
+        Using board As CardBoardForm = OpenBoard()
+            ' wav113 is missing: replay skips it and plays the rest.
+            For Each name As Integer In {111, 112}
+                MakeWav(IO.Path.Combine(board.wavPath, "wav" & name & ".wav"))
+            Next
+            For Each key As Char In "1239"
+                Press(board, key)
+            Next
+            board.Button1.PerformClick()
+            Assert.Equal(3S, board.card_list_no)
+            Assert.Equal({"111", "112", "113", "", ""}, board.card)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrintingDrawsTheLineOnThePage()
         Using board As CardBoardForm = OpenBoard()
             For Each key As Char In "12345"

@@ -18,6 +18,28 @@ Friend Module TestData
     End Sub
 
     ''' <summary>
+    ''' Writes a wav of a tenth of a second's silence: PCM, 8000 Hz, 16 bits, mono.
+    ''' </summary>
+    Public Sub MakeWav(ByVal path As String)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
+        Using wav As New IO.BinaryWriter(IO.File.Create(path))
+            wav.Write(Text.Encoding.ASCII.GetBytes("RIFF"))
+            wav.Write(36 + 1600)
+            wav.Write(Text.Encoding.ASCII.GetBytes("WAVEfmt "))
+            wav.Write(16)
+            wav.Write(1S)       ' PCM
+            wav.Write(1S)       ' mono
+            wav.Write(8000)
+            wav.Write(16000)    ' bytes a second
+            wav.Write(2S)       ' bytes a sample
+            wav.Write(16S)      ' bits a sample
+            wav.Write(Text.Encoding.ASCII.GetBytes("data"))
+            wav.Write(1600)
+            wav.Write(New Byte(1599) {})
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Makes img111 to img113, img311 to img313, img341 and img343 (not img342) beside the
     ''' program, where the board reads them, and opens the board.
     ''' </summary>

@@ -8,6 +8,7 @@ Public Class VoiceTests
         MakeJpg(IO.Path.Combine(animals, "1", "cat.jpg"), 300, 600)
         MakeJpg(IO.Path.Combine(animals, "2", "eat.jpg"), 400, 300)
         MakeJpg(IO.Path.Combine(animals, "3", "go.jpg"), 400, 300)
+        MakeWav(IO.Path.Combine(animals, "3", "go.wav"))
         Dim voice As New Voice()
         voice.Show()
         Assert.Equal({"animals"}, voice.LstCard.Items.Cast(Of String)())
@@ -18,6 +19,7 @@ Public Class VoiceTests
         Assert.Contains(New Size(125, 94), sizes)
         voice.LBox1.SelectedIndex = 0
         voice.LBox3.SelectedIndex = 0
+        voice.Button1.PerformClick()
         voice.Button3.PerformClick()
         Assert.Equal({-1, -1, -1}, {voice.LBox1.SelectedIndex, voice.LBox2.SelectedIndex, voice.LBox3.SelectedIndex})
         voice.Button2.PerformClick()
