@@ -113,7 +113,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(0).Image
                     card_fname = card_select_1 & card_select_2 & "1"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "1.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -123,7 +123,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(1).Image
                     card_fname = card_select_1 & card_select_2 & "2"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "2.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -132,7 +132,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image1(2).Image
                     card_fname = card_select_1 & card_select_2 & "3"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & "3.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -142,7 +142,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(0).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "1"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "1.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -152,7 +152,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(1).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "2"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "2.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -162,7 +162,7 @@ Partial Friend Class CardBoardForm
                     Img2.Image = Image2(2).Image
                     card_fname = card_selectB_1 & card_selectB_2 & "3"
                     On Error Resume Next
-                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & "3.wav", AudioPlayMode.Background)
+                    If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
                     On Error GoTo 0
                     Call list_card()
                 End If
@@ -334,7 +334,7 @@ Partial Friend Class CardBoardForm
         ' The card name is category, number and card position joined as digits. Category 2, number
         ' 5, third card gives "253", which plays wav253.wav and matches img253.jpg.
         card_fname = card_select_1 & card_select_2 & Index + 1
-        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_select_1 & card_select_2 & Index + 1 & ".wav", AudioPlayMode.Background)
+        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
         On Error GoTo 0
         Call list_card()
 
@@ -346,7 +346,7 @@ Partial Friend Class CardBoardForm
         On Error Resume Next
         Img2.Image = Image2(Index).Image
         card_fname = card_selectB_1 & card_selectB_2 & Index + 1
-        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_selectB_1 & card_selectB_2 & Index + 1 & ".wav", AudioPlayMode.Background)
+        If IO.File.Exists(wavPath & "wav" & card_fname & ".wav") Then My.Computer.Audio.Play(wavPath & "wav" & card_fname & ".wav", AudioPlayMode.Background)
         On Error GoTo 0
         Call list_card()
     End Sub
