@@ -83,15 +83,15 @@ Public Class Voice
     ''' </summary>
     Private Sub BtnSpeak_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If LBox1.SelectedIndex >= 0 Then
-            ' stBoxN(k) holds the file behind item k, so the index recorded on click selects the
-            ' picture's path.
-            Speak_Card(stBox1(idxBox1))
+            ' stBoxN(k) holds the file behind item k, so the selected index, however it was
+            ' chosen, selects the picture's path.
+            Speak_Card(stBox1(LBox1.SelectedIndex))
         End If
         If LBox2.SelectedIndex >= 0 Then
-            Speak_Card(stBox2(idxBox2))
+            Speak_Card(stBox2(LBox2.SelectedIndex))
         End If
         If LBox3.SelectedIndex >= 0 Then
-            Speak_Card(stBox3(idxBox3))
+            Speak_Card(stBox3(LBox3.SelectedIndex))
         End If
     End Sub
 
@@ -134,6 +134,7 @@ Public Class Voice
                 Dim image As Image = System.Drawing.Bitmap.FromFile(filename)
                 img = createThumbnail(image, LBox1.ClientSize.Width - spacing * 2, LBox1.ItemHeight - spacing * 2)
                 LBox1.Items.Add(img)
+                image.Dispose()
             Next
         End If
 
