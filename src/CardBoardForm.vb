@@ -441,9 +441,11 @@ Partial Friend Class CardBoardForm
 
         Dim Font As New Font("ＭＳ ゴシック", 30)
         e.Graphics.DrawString(d, Font, Brushes.Black, 80, 100)
+        Font.Dispose()
 
         Dim Font2 As New Font("ＭＳ ゴシック", 12)
         e.Graphics.DrawString("つたえよう", Font2, Brushes.Black, 1000, 700)
+        Font2.Dispose()
         If card_list_no <> 0 Then
 
             For i As Short = 0 To CInt(card_list_no - 1)
@@ -469,7 +471,7 @@ Partial Friend Class CardBoardForm
         ' PrintDialog1 works on PrintDocument1, so the printer chosen there is the one the preview
         ' prints to.
         PrintDialog1.Document = PrintDocument1
-        PrintDialog1.ShowDialog()
+        If PrintDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
