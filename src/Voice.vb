@@ -43,7 +43,7 @@ Public Class Voice
         LBox_DrawItem(sender, e, LBox2)
     End Sub
 
-    Private Sub LBox3_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles LBox3.DrawItem, LBox3.DrawItem
+    Private Sub LBox3_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles LBox3.DrawItem
         If e.Index = -1 Then Return
         LBox_DrawItem(sender, e, LBox3)
     End Sub
