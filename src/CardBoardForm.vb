@@ -448,7 +448,7 @@ Partial Friend Class CardBoardForm
         Font2.Dispose()
         If card_list_no <> 0 Then
 
-            For i As Short = 0 To CInt(card_list_no - 1)
+            For i As Short = 0 To card_list_no - 1
 
                 ' Cards step 210 units apart from x = 50, so the fifth card starts at x = 890 on
                 ' the landscape page.
