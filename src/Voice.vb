@@ -3,7 +3,6 @@ Imports System.IO
 Public Class Voice
     Private Const spacing As Integer = 3
     Private Const spacing2 As Integer = 5
-    Private idxBox1, idxBox2, idxBox3 As Integer
     Private stBox1(), stBox2(), stBox3() As String
 
     ''' <summary>
@@ -60,21 +59,6 @@ Public Class Voice
 
     Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
-    End Sub
-
-    Private Sub Lbox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBox1.Click
-        Dim obj As System.Windows.Forms.ListBox = sender
-        idxBox1 = obj.SelectedIndex
-    End Sub
-
-    Private Sub Lbox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBox2.Click
-        Dim obj As System.Windows.Forms.ListBox = sender
-        idxBox2 = obj.SelectedIndex
-    End Sub
-
-    Private Sub Lbox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBox3.Click
-        Dim obj As System.Windows.Forms.ListBox = sender
-        idxBox3 = obj.SelectedIndex
     End Sub
 
     ''' <summary>
